@@ -1,0 +1,53 @@
+Option Strict On
+Option Explicit On
+
+
+
+<Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute(),  _
+ Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Editors.SettingsDesigner.SettingsSingleFileGenerator", "10.0.0.0"),  _
+ Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
+Friend NotInheritable Class Settings
+    Inherits Global.System.Configuration.ApplicationSettingsBase
+    
+    Private Shared defaultInstance As Settings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New Settings()),Settings)
+    
+#Region "My.Settings Auto-Save Functionality"
+Private Shared addedHandler As Boolean
+
+Private Shared addedHandlerLockObject As New Object
+
+<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
+Private Shared Sub AutoSaveSettings(ByVal sender As Global.System.Object, ByVal e As Global.System.EventArgs)
+    If My.Application.SaveMySettingsOnExit Then
+        defaultInstance.Save()
+    End If
+End Sub
+#End Region
+    
+    Public Shared ReadOnly Property [Default]() As Settings
+        Get
+            
+           If Not addedHandler Then
+                SyncLock addedHandlerLockObject
+                    If Not addedHandler Then
+                        AddHandler My.Application.Shutdown, AddressOf AutoSaveSettings
+                        addedHandler = True
+                    End If
+                End SyncLock
+            End If
+            Return defaultInstance
+        End Get
+    End Property
+    
+    <Global.System.Configuration.UserScopedSettingAttribute(),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Configuration.DefaultSettingValueAttribute("a (1)")>  _
+    Public Property Setting_skin() As String
+        Get
+            Return CType(Me("Setting_skin"),String)
+        End Get
+        Set
+            Me("Setting_skin") = value
+        End Set
+    End Property
+End Class
