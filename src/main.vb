@@ -80,7 +80,7 @@ Partial Public Class main
         Try
             Dim fInformation As System.IO.FileInfo = Nothing
             Dim Size As Double = 0
-            fInformation = New System.IO.FileInfo(Application.StartupPath & "\Words.Mdb")
+            fInformation = New System.IO.FileInfo(Application.StartupPath & "\Words.mdb")
             ' Converts bytes to kilobytes as a Double, so fractions are kept. For example, 1,536
             ' bytes shows as 1.5.
             Size = fInformation.Length / 1024
