@@ -107,6 +107,8 @@ Public Class JobTests
     <Fact>
     Public Sub Picking_a_cell_shows_the_other_column_in_the_meaning_box()
         Ui.Run(Sub(form)
+                   form.DataGridView1.CurrentCell = form.DataGridView1.Rows(2).Cells(0)
+                   Assert.Equal("", form.TextBox2.Text)
                    Ui.Pump(2500)
                    form.DataGridView1.CurrentCell = form.DataGridView1.Rows(3).Cells(0)
                    Assert.Equal("خانه", form.TextBox2.Text)
