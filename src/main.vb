@@ -14,18 +14,18 @@ Partial Public Class main
         Environment.Exit(1)
     End Sub
     ''' <summary>
-    ''' Environment.Exit ends the process at once and does not return. The tray icon is therefore
-    ''' hidden only when the user answers No and the close is cancelled.
+    ''' Environment.Exit ends the process at once and does not return, so the tray icon is hidden
+    ''' before it. When the user answers No, the close is cancelled and the icon stays.
     ''' </summary>
     Private Sub index_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim result As DialogResult = DialogResult.None
         result = MessageBox.Show("آیا به خروج از برنامه اطمینان دارید؟", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         If result = DialogResult.Yes Then
+            NotifyIcon1.Visible = False
             Environment.Exit(1)
         Else
             e.Cancel = True
         End If
-        NotifyIcon1.Visible = False
     End Sub
     Public Sub skin()
         ' Builds the skin path from the saved setting. For example, a setting of "Blue" loads
@@ -93,7 +93,7 @@ Partial Public Class main
     Private Sub index_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         If e.Button = MouseButtons.Right Then
             ContextMenuStrip1.Show()
-            ContextMenuStrip1.Location = New Point(e.X, e.Y)
+            ContextMenuStrip1.Location = PointToScreen(New Point(e.X, e.Y))
         End If
     End Sub
     Private Sub ContextMenuStrip1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContextMenuStrip1.Click
@@ -106,6 +106,7 @@ Partial Public Class main
         ' Speak is synchronous, so the form does not respond until the word has been spoken. A
         ' Rate of 0 is the middle of the -10 to 10 range.
         speaks.Speak(txt_Search.Text)
+        speaks.Dispose()
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
@@ -144,6 +145,7 @@ Partial Public Class main
 
             If ComboBox2.SelectedIndex = 0 Then
                 If (Not String.IsNullOrEmpty(txt_Search.Text)) Then
+                    TextBox2.Text = ""
                     If ComboBox1.SelectedIndex = 0 Then
                         ' The loop does not stop at the first match, so when a word is in several
                         ' rows the meaning from the last row is shown. lst2 and lst1 hold
@@ -188,14 +190,15 @@ Partial Public Class main
             End If
             ' Assigning Text moves the caret to the start and, when a replacement happens,
             ' re-enters this handler with the converted text. The match above ran on the text as
-            ' typed, so the converted text is matched on that second pass. SendKeys then puts the
-            ' caret back at the end.
+            ' typed, so the converted text is matched on that second pass. The caret is then put
+            ' back where it was.
+            Dim caret As Integer = txt_Search.SelectionStart
             txt_Search.Text = txt_Search.Text.Replace("ی", "ي")
-            System.Windows.Forms.SendKeys.Send("{End}")
+            txt_Search.SelectionStart = caret
 
             txt_Search.Focus()
         Catch
-
+            MessageBox.Show(Err.Description, String.Empty, MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
 
 
@@ -203,7 +206,8 @@ Partial Public Class main
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         If (Not String.IsNullOrEmpty(txt_Search.Text)) Then
-            TextBox2.Text = WebBrowser1.Document.GetElementById("result_box").OuterText
+            Dim result_box As HtmlElement = WebBrowser1.Document?.GetElementById("result_box")
+            If result_box IsNot Nothing Then TextBox2.Text = result_box.OuterText
             PictureBox3.Visible = False
         Else
             TextBox2.Text = ""
@@ -333,10 +337,10 @@ Partial Public Class main
         Dim result As DialogResult = DialogResult.None
         result = MessageBox.Show("آیا به خروج از برنامه اطمینان دارید؟", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         If result = DialogResult.Yes Then
+            NotifyIcon1.Visible = False
             Environment.Exit(1)
 
         End If
-        NotifyIcon1.Visible = False
     End Sub
 
     Private Sub انگلیسیبهفارسیToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles انگلیسیبهفارسیToolStripMenuItem.Click
@@ -363,9 +367,9 @@ Partial Public Class main
         Dim result As DialogResult = DialogResult.None
         result = MessageBox.Show("آیا به خروج از برنامه اطمینان دارید؟", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         If result = DialogResult.Yes Then
+            NotifyIcon1.Visible = False
             Environment.Exit(1)
         End If
-        NotifyIcon1.Visible = False
     End Sub
 
     Private Sub دربارهماToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles دربارهماToolStripMenuItem.Click
@@ -421,5 +425,6 @@ Partial Public Class main
         Dim speaks As New System.Speech.Synthesis.SpeechSynthesizer
         speaks.Rate = 0
         speaks.Speak(TextBox2.Text)
+        speaks.Dispose()
     End Sub
 End Class

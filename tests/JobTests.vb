@@ -20,6 +20,8 @@ Public Class JobTests
         Ui.Run(Sub(form)
                    form.txt_Search.Text = "apple"
                    Assert.Equal("سيب", form.TextBox2.Text)
+                   form.txt_Search.Text = "apples"
+                   Assert.Equal("", form.TextBox2.Text)
                    form.txt_Search.Text = ""
                    Assert.Equal("", form.TextBox2.Text)
                End Sub)
@@ -83,6 +85,10 @@ Public Class JobTests
                    Ui.Pump(300)
                    Assert.Equal("good morning", form.TextBox2.Text)
                    Assert.False(form.PictureBox3.Visible)
+                   ' A page still loading has no result yet: the meaning box keeps what it shows.
+                   form.WebBrowser1.Document = Nothing
+                   Ui.Pump(300)
+                   Assert.Equal("good morning", form.TextBox2.Text)
                End Sub)
     End Sub
 

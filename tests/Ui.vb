@@ -15,6 +15,8 @@ Friend Module Ui
                                          Pump(300)
                                          test(form)
                                          form.Hide()
+                                         ' Mono's finalizer fails to take a tray icon down once the window system is gone.
+                                         form.NotifyIcon1.Dispose()
                                      Catch ex As Exception
                                          failure = ex
                                      End Try
