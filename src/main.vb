@@ -1,8 +1,8 @@
 Imports System.Data.OleDb
 
 Partial Public Class main
-    Public lst1 As New ArrayList
-    Public lst2 As New ArrayList
+    Public persianWords As New ArrayList
+    Public englishWords As New ArrayList
     Private str_search As String = ""
 
     Private Sub index_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
@@ -55,10 +55,10 @@ Partial Public Class main
             dt1.Load(datar147)
             DataGridView1.DataSource = dt1
             While datar.Read
-                ' lst2 gets column 0 and lst1 gets column 1 at the same index, so lst1(i) is the
-                ' other side of lst2(i).
-                lst2.Add(datar.GetString(0).ToLower)
-                lst1.Add(datar.GetString(1).ToLower)
+                ' englishWords gets column 0 and persianWords gets column 1 at the same index, so
+                ' persianWords(i) is the other side of englishWords(i).
+                englishWords.Add(datar.GetString(0).ToLower)
+                persianWords.Add(datar.GetString(1).ToLower)
             End While
         End If
         all_cn.Close()
@@ -148,17 +148,17 @@ Partial Public Class main
                     TextBox2.Text = ""
                     If ComboBox1.SelectedIndex = 0 Then
                         ' The loop does not stop at the first match, so when a word is in several
-                        ' rows the meaning from the last row is shown. lst2 and lst1 hold
-                        ' lowercased values, so input with capitals never matches.
-                        For i = 0 To lst1.Count - 1
-                            If lst2(i).ToString = txt_Search.Text Then
-                                TextBox2.Text = lst1(i).ToString
+                        ' rows the meaning from the last row is shown. englishWords and persianWords
+                        ' hold lowercased values, so input with capitals never matches.
+                        For i = 0 To persianWords.Count - 1
+                            If englishWords(i).ToString = txt_Search.Text Then
+                                TextBox2.Text = persianWords(i).ToString
                             End If
                         Next
                     Else
-                        For i = 0 To lst2.Count - 1
-                            If lst1(i).ToString = txt_Search.Text Then
-                                TextBox2.Text = lst2(i).ToString
+                        For i = 0 To englishWords.Count - 1
+                            If persianWords(i).ToString = txt_Search.Text Then
+                                TextBox2.Text = englishWords(i).ToString
                             End If
                         Next
                     End If

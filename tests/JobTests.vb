@@ -7,7 +7,7 @@ Public Class JobTests
     Public Sub Start_loads_the_words_and_shows_their_count_and_the_database_size()
         Ui.Run(Sub(form)
                    Assert.Equal(14, form.DataGridView1.Rows.Count)
-                   Assert.Equal(14, form.lst1.Count)
+                   Assert.Equal(14, form.persianWords.Count)
                    Assert.StartsWith("14  :", form.Label2.Text)
                    Dim kb As Double = New FileInfo(Path.Combine(Application.StartupPath, "Words.mdb")).Length / 1024
                    Assert.StartsWith(" kb" & kb & ":", form.Label5.Text)
