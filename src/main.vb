@@ -36,29 +36,29 @@ Partial Public Class main
         Me.skin()
         Dim all_cn As New OleDbConnection
         all_cn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=|DataDirectory|\Words.mdb;user id=; password=;"
-        Dim cm147 As New OleDbCommand
-        Dim cm As New OleDbCommand
+        Dim listCommand As New OleDbCommand
+        Dim gridCommand As New OleDbCommand
 
         all_cn.Open()
-        cm.Connection = all_cn
-        cm147.Connection = all_cn
+        gridCommand.Connection = all_cn
+        listCommand.Connection = all_cn
 
-        cm.CommandText = "select * from fatoen"
-        cm147.CommandText = "select * from fatoen"
-        ' Two readers run the same query. datar147 fills the grid's DataTable and datar fills the
-        ' parallel lists. When the table has no rows, neither the grid nor the lists get any data.
-        Dim datar As OleDbDataReader = cm147.ExecuteReader
-        Dim datar147 As OleDbDataReader = cm.ExecuteReader
+        gridCommand.CommandText = "select * from fatoen"
+        listCommand.CommandText = "select * from fatoen"
+        ' Two readers run the same query. gridReader fills the grid's DataTable and listReader fills
+        ' the parallel lists. When the table has no rows, neither the grid nor the lists get any data.
+        Dim listReader As OleDbDataReader = listCommand.ExecuteReader
+        Dim gridReader As OleDbDataReader = gridCommand.ExecuteReader
 
-        If datar.HasRows Then
+        If listReader.HasRows Then
             Dim dt1 As New DataTable
-            dt1.Load(datar147)
+            dt1.Load(gridReader)
             DataGridView1.DataSource = dt1
-            While datar.Read
+            While listReader.Read
                 ' englishWords gets column 0 and persianWords gets column 1 at the same index, so
                 ' persianWords(i) is the other side of englishWords(i).
-                englishWords.Add(datar.GetString(0).ToLower)
-                persianWords.Add(datar.GetString(1).ToLower)
+                englishWords.Add(listReader.GetString(0).ToLower)
+                persianWords.Add(listReader.GetString(1).ToLower)
             End While
         End If
         all_cn.Close()
