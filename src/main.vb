@@ -379,14 +379,14 @@ Partial Public Class main
     Private Sub ToolStripMenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem6.Click
         About.Show()
     End Sub
-    Private in1 As Integer = 0
+    Private secondsSinceStart As Integer = 0
     ''' <summary>
-    ''' in1 is counted up once a second by Timer2, which is enabled from design time. Cell changes
-    ''' are ignored until it exceeds 1, about two seconds after start. This stops the current cell
-    ''' set while binding at load from filling TextBox2.
+    ''' secondsSinceStart is counted up once a second by Timer2, which is enabled from design
+    ''' time. Cell changes are ignored until it exceeds 1, about two seconds after start. This
+    ''' stops the current cell set while binding at load from filling TextBox2.
     ''' </summary>
     Private Sub DataGridView1_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.CurrentCellChanged
-        If in1 > 1 Then
+        If secondsSinceStart > 1 Then
             ' Selecting a cell in either column shows the word from the other column.
             If DataGridView1.CurrentCell.ColumnIndex() = 0 Then
                 TextBox2.Text() = DataGridView1.Rows(DataGridView1.CurrentCell.RowIndex).Cells(1).Value.ToString()
@@ -399,7 +399,7 @@ Partial Public Class main
     End Sub
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
-        in1 += 1
+        secondsSinceStart += 1
     End Sub
 
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
