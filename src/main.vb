@@ -67,8 +67,8 @@ Partial Public Class main
         DataGridView1.Columns(1).Width = 132
 
         Label2.Text = Me.DataGridView1.Rows.Count & "  :  تـعداد کـلمـات مـوجـود در بانــک"
-        ComboBox1.SelectedIndex() = 0
-        ComboBox2.SelectedIndex() = 0
+        ComboBox1.SelectedIndex = 0
+        ComboBox2.SelectedIndex = 0
         GetdbSize()
 
         NotifyIcon1.BalloonTipText = "به برنامه دیکشنری ما خوش آمدید جهت تست برنامه"
@@ -180,7 +180,7 @@ Partial Public Class main
                         Application.DoEvents()
                     End While
 
-                    WebBrowser1.Document.GetElementById("source").InnerText() = txt_Search.Text
+                    WebBrowser1.Document.GetElementById("source").InnerText = txt_Search.Text
                     ' Timer1 ticks every 1 ms and copies "result_box" into TextBox2 on each tick.
                     ' It stops only when the search box is empty.
                     Timer1.Enabled = True
@@ -270,7 +270,7 @@ Partial Public Class main
                     ' during the scan. "Not found" is shown when the last row is reached without a
                     ' match.
                     If DataGridView1.Rows(i).Cells(1).Value.ToString = txt_Search.Text OrElse Convert.ToString(DataGridView1.Rows(i).Cells(1).Value).ToLower = txt_Search.Text Then
-                        DataGridView1.CurrentCell = (DataGridView1.Rows(i).Cells(1))
+                        DataGridView1.CurrentCell = DataGridView1.Rows(i).Cells(1)
                         PictureBox5.Visible = False
                         Label10.Visible = False
 
@@ -288,7 +288,7 @@ Partial Public Class main
 
                 For i = 0 To DataGridView1.Rows.Count - 1
                     If DataGridView1.Rows(i).Cells(0).Value.ToString = txt_Search.Text OrElse Convert.ToString(DataGridView1.Rows(i).Cells(0).Value).ToLower = txt_Search.Text Then
-                        DataGridView1.CurrentCell = (DataGridView1.Rows(i).Cells(0))
+                        DataGridView1.CurrentCell = DataGridView1.Rows(i).Cells(0)
                         PictureBox5.Visible = False
                         Label10.Visible = False
                         Exit For
@@ -388,12 +388,12 @@ Partial Public Class main
     Private Sub DataGridView1_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.CurrentCellChanged
         If secondsSinceStart > 1 Then
             ' Selecting a cell in either column shows the word from the other column.
-            If DataGridView1.CurrentCell.ColumnIndex() = 0 Then
-                TextBox2.Text() = DataGridView1.Rows(DataGridView1.CurrentCell.RowIndex).Cells(1).Value.ToString()
+            If DataGridView1.CurrentCell.ColumnIndex = 0 Then
+                TextBox2.Text = DataGridView1.Rows(DataGridView1.CurrentCell.RowIndex).Cells(1).Value.ToString()
             End If
 
-            If DataGridView1.CurrentCell.ColumnIndex() = 1 Then
-                TextBox2.Text() = DataGridView1.Rows(DataGridView1.CurrentCell.RowIndex).Cells(0).Value.ToString()
+            If DataGridView1.CurrentCell.ColumnIndex = 1 Then
+                TextBox2.Text = DataGridView1.Rows(DataGridView1.CurrentCell.RowIndex).Cells(0).Value.ToString()
             End If
         End If
     End Sub
